@@ -1,0 +1,52 @@
+Imports System.IO
+Imports System.Reflection
+
+Public Class LanvaNexTests
+
+    ' The windows as the program joins them: Form1 is the one it starts, ActivateWindow the one Form1's button opens.
+    Private Shared ReadOnly Main As Form1 = My.MyProject.Forms.Form1
+
+    Private Shared Function OpenActivateWindow() As ActivateWindow
+        Main.Show()
+        Click(Main.Activate_PRO_Button)
+        Return My.MyProject.Forms.ActivateWindow
+    End Function
+
+    Private Shared Sub Click(control As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+
+    ' Clicks the control and returns the text of the message box it opens, closing that box.
+    Private Shared Function MessageOf(control As Control) As String
+        Dim Text As String = Nothing
+        Dim Timer As New Timer With {.Interval = 100}
+        AddHandler Timer.Tick, Sub()
+                                   For Each Box As Form In Application.OpenForms
+                                       If Box.GetType().Name = "MessageBoxForm" Then
+                                           Text = Box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Box)
+                                           Box.Close()
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        Timer.Start()
+        Click(control)
+        Timer.Dispose()
+        Return Text
+    End Function
+
+    Private Shared Function KeyMessage(window As ActivateWindow, key As String) As String
+        window.TextBox1.Text = key
+        Return MessageOf(window.Activate_Button)
+    End Function
+
+    <Fact>
+    Public Sub Activation_refuses_short_and_unknown_keys()
+        Dim Window = OpenActivateWindow()
+        Assert.True(Window.Visible)
+        Assert.Equal("Please enter a correct product key.", KeyMessage(Window, "abcd"))
+        Assert.Equal("Product key incorrect", KeyMessage(Window, "abcde"))
+        Assert.False(File.Exists(globalvariables.localappdata + "\ValdaNix\LanvaNex\productkey.txt"))
+    End Sub
+
+End Class
