@@ -29,6 +29,9 @@ Partial Class Form1
         'Check_For_Updates_Label
         '
         Me.Check_For_Updates_Label.AutoSize = True
+        Me.Check_For_Updates_Label.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Check_For_Updates_Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Check_For_Updates_Label.ForeColor = System.Drawing.SystemColors.Highlight
         Me.Check_For_Updates_Label.Location = New System.Drawing.Point(13, 17)
         Me.Check_For_Updates_Label.Name = "Check_For_Updates_Label"
         Me.Check_For_Updates_Label.Size = New System.Drawing.Size(96, 13)

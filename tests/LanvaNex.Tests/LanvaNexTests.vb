@@ -49,4 +49,21 @@ Public Class LanvaNexTests
         Assert.False(File.Exists(globalvariables.localappdata + "\ValdaNix\LanvaNex\productkey.txt"))
     End Sub
 
+    <Fact>
+    Public Sub A_newer_published_version_holds_activation_back()
+        Dim Published = Path.GetTempFileName()
+        globalvariables.updateurl = New Uri(Published).AbsoluteUri
+        Dim Window = OpenActivateWindow()
+
+        File.WriteAllText(Published, "9.9.9.9" & vbLf)
+        Click(Main.Check_For_Updates_Label)
+        Assert.Equal("New Update Available", Main.Check_For_Updates_Label.Text)
+        Assert.Equal("A new update is avliable for LanvaNex. Please up date to the latest version before activating PRO.", KeyMessage(Window, "wrong-key-123"))
+
+        File.WriteAllText(Published, GetType(Form1).Assembly.GetName().Version.ToString())
+        Click(Main.Check_For_Updates_Label)
+        Assert.NotEqual("New Update Available", Main.Check_For_Updates_Label.Text)
+        File.Delete(Published)
+    End Sub
+
 End Class
