@@ -66,4 +66,29 @@ Public Class LanvaNexTests
         File.Delete(Published)
     End Sub
 
+    <Fact>
+    Public Sub The_links_hand_their_addresses_to_explorer()
+        Dim Log = Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("EXPLORER_LOG", Log)
+        Environment.SetEnvironmentVariable("PATH", Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs")) & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Dim Window = OpenActivateWindow()
+
+        Click(Window.Activate_OpenSite_Label)
+        Assert.Equal("https://vendor.example/downloads/pro-checkout/", LastLine(Log, 1))
+        Click(Window.Activate_Contact_Us_Label)
+        Assert.Equal("https://vendor.example/contact-us/", LastLine(Log, 2))
+        File.Delete(Log)
+    End Sub
+
+    ' Waits up to five seconds for the log to hold the given number of lines, and returns the last.
+    Private Shared Function LastLine(log As String, count As Integer) As String
+        Dim Lines = File.ReadAllLines(log)
+        For i = 1 To 50
+            If Lines.Length >= count Then Exit For
+            Threading.Thread.Sleep(100)
+            Lines = File.ReadAllLines(log)
+        Next
+        Return Lines.LastOrDefault()
+    End Function
+
 End Class
