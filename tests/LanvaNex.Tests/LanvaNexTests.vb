@@ -16,8 +16,8 @@ Public Class LanvaNexTests
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
 
-    ' Clicks the control and returns the text of the message box it opens, closing that box.
-    Private Shared Function MessageOf(control As Control) As String
+    ' Enters the key, clicks Activate and returns the text of the message box it opens, closing that box.
+    Private Shared Function KeyMessage(window As ActivateWindow, key As String) As String
         Dim Text As String = Nothing
         Dim Timer As New Timer With {.Interval = 100}
         AddHandler Timer.Tick, Sub()
@@ -29,15 +29,11 @@ Public Class LanvaNexTests
                                        End If
                                    Next
                                End Sub
+        window.TextBox1.Text = key
         Timer.Start()
-        Click(control)
+        Click(window.Activate_Button)
         Timer.Dispose()
         Return Text
-    End Function
-
-    Private Shared Function KeyMessage(window As ActivateWindow, key As String) As String
-        window.TextBox1.Text = key
-        Return MessageOf(window.Activate_Button)
     End Function
 
     <Fact>
